@@ -1,4 +1,5 @@
-' All tests share DalnonoContact's one list, so they stay in this one class and run one after another.
+' The tests of DalnonoContact share its one list, so they stay in this one class and run one after another;
+' the dialog test ends on Show(), which loads the shipped file again, so their order does not matter.
 Public Class ContactTests
 
   ''' <summary>
