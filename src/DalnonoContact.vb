@@ -38,11 +38,12 @@ Public Class DalnonoContact
   End Sub
 
   ''' <summary>
-  ''' Modal: returns only after the user closes the dialog.
+  ''' Modal: returns only after the user closes the dialog, which is then disposed.
   ''' </summary>
   Private Shared Sub ShowDialog()
-    Dim f As New frmDalnonoContact
-    f.Display(_CountryContacts)
+    Using f As New frmDalnonoContact
+      f.Display(_CountryContacts)
+    End Using
   End Sub
 
 

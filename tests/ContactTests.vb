@@ -49,15 +49,17 @@ Public Class ContactTests
   End Sub
 
   ''' <summary>
-  ''' Opens the modal dialog through show, reads each tab's id, flag colour and text (or what went wrong), and clicks OK.
+  ''' Opens the modal dialog through show, reads each tab's id, flag colour and text (or what went wrong), clicks OK
+  ''' and checks that the closed dialog was disposed.
   ''' </summary>
   Private Shared Function ReadDialog(ByVal show As Action) As List(Of String)
     Dim tabs As New List(Of String)
+    Dim dialog As Form = Nothing
     Dim handler As EventHandler =
       Sub()
         If Application.OpenForms.Count = 0 Then Return
         RemoveHandler Application.Idle, handler
-        Dim dialog As Form = Application.OpenForms(0)
+        dialog = Application.OpenForms(0)
         Try
           Dim tabControl = CType(dialog.Controls("TabControl1"), TabControl)
           For Each tab As TabPage In tabControl.TabPages
@@ -72,6 +74,7 @@ Public Class ContactTests
       End Sub
     AddHandler Application.Idle, handler
     show()
+    Assert.True(dialog.IsDisposed)
     Return tabs
   End Function
 
